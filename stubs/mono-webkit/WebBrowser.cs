@@ -128,8 +128,9 @@ namespace Mono.WebKit
                      ProgressChanged(this, new ProgressChangedEventArgs(total, response.ContentLength < 0 ? total : (int)response.ContentLength));
                }
             }
-         } catch (System.Exception e) {
-            // The page is left empty, as a browser shows its error page in its place.
+         } catch (System.Exception e) when (e is WebException || e is IOException || e is NotSupportedException) {
+            // The page is left empty, as a browser shows its error page in its place; a fault of
+            // the window's own event handlers is not caught here.
             Console.Error.WriteLine("{0}: {1}", url, e.Message);
          }
       }
