@@ -19,10 +19,11 @@ Friend Module BrowserWindow
    Sub WaitForPage(ByVal form As Form, ByVal action As Action)
       Dim completed As Boolean = False
       Dim handler As WebBrowserDocumentCompletedEventHandler = Sub(sender, e) completed = True
-      AddHandler CType(form.Controls("WebBrowser1"), WebBrowser).DocumentCompleted, handler
+      Dim browser As WebBrowser = CType(form.Controls("WebBrowser1"), WebBrowser)
+      AddHandler browser.DocumentCompleted, handler
       action()
       Pump(Function() completed)
-      RemoveHandler CType(form.Controls("WebBrowser1"), WebBrowser).DocumentCompleted, handler
+      RemoveHandler browser.DocumentCompleted, handler
       Assert.True(completed, "no page completed")
    End Sub
 
