@@ -37,15 +37,11 @@ Public Class frmKidsNetLinksChristianEdition
       WebBrowser1.GoHome()
    End Sub
 
-   ''' <summary>
-   ''' Bound to btnOpenIE through Handles, despite the method name; btnGoogle is handled by
-   ''' btnGoogle_Click_1.
-   ''' </summary>
-   Private Sub btnGoogle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenIE.Click
+   Private Sub btnOpenIE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenIE.Click
       Process.Start("http://www.google.com")   'Uses the default browser to open the page.  Doesn't stay on the same program.
    End Sub
 
-   Private Sub btnGoogle_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoogle.Click
+   Private Sub btnGoogle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoogle.Click
       'Uses the web browser to navigate to a page.
       txtboxAddressBar.Text = "http://www.google.com"
       ' The address bar is set before navigating so it shows the target while the page loads;
@@ -69,10 +65,7 @@ Public Class frmKidsNetLinksChristianEdition
       WebBrowser1.Navigate(txtboxAddressBar.Text)
    End Sub
 
-   ''' <summary>
-   ''' Bound to btnWeather through Handles, despite the method name.
-   ''' </summary>
-   Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeather.Click
+   Private Sub btnWeather_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeather.Click
       'Weather Page
       txtboxAddressBar.Text = "http://www.weather.com"
       WebBrowser1.Navigate(txtboxAddressBar.Text)
