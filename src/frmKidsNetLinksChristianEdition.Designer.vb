@@ -34,7 +34,7 @@ Partial Class frmKidsNetLinksChristianEdition
       Me.lblQuickLinks = New System.Windows.Forms.Label
       Me.btnHome = New System.Windows.Forms.Button
       Me.btnOpenIE = New System.Windows.Forms.Button
-      Me.lblGoogle = New System.Windows.Forms.Label
+      Me.lblTopLinks = New System.Windows.Forms.Label
       Me.btnGoogle = New System.Windows.Forms.Button
       Me.btnMSNBC = New System.Windows.Forms.Button
       Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
@@ -149,14 +149,14 @@ Partial Class frmKidsNetLinksChristianEdition
       Me.btnOpenIE.Text = "Launch I.E."
       Me.btnOpenIE.UseVisualStyleBackColor = True
       '
-      'lblGoogle
+      'lblTopLinks
       '
-      Me.lblGoogle.AutoSize = True
-      Me.lblGoogle.Location = New System.Drawing.Point(530, 64)
-      Me.lblGoogle.Name = "lblGoogle"
-      Me.lblGoogle.Size = New System.Drawing.Size(54, 13)
-      Me.lblGoogle.TabIndex = 11
-      Me.lblGoogle.Text = "Top Links"
+      Me.lblTopLinks.AutoSize = True
+      Me.lblTopLinks.Location = New System.Drawing.Point(530, 64)
+      Me.lblTopLinks.Name = "lblTopLinks"
+      Me.lblTopLinks.Size = New System.Drawing.Size(54, 13)
+      Me.lblTopLinks.TabIndex = 11
+      Me.lblTopLinks.Text = "Top Links"
       '
       'btnGoogle
       '
@@ -279,7 +279,7 @@ Partial Class frmKidsNetLinksChristianEdition
       Me.Controls.Add(Me.btnWeather)
       Me.Controls.Add(Me.btnMSNBC)
       Me.Controls.Add(Me.btnGoogle)
-      Me.Controls.Add(Me.lblGoogle)
+      Me.Controls.Add(Me.lblTopLinks)
       Me.Controls.Add(Me.btnOpenIE)
       Me.Controls.Add(Me.btnHome)
       Me.Controls.Add(Me.lblQuickLinks)
@@ -315,7 +315,7 @@ Partial Class frmKidsNetLinksChristianEdition
    Friend WithEvents lblQuickLinks As System.Windows.Forms.Label
    Friend WithEvents btnHome As System.Windows.Forms.Button
    Friend WithEvents btnOpenIE As System.Windows.Forms.Button
-   Friend WithEvents lblGoogle As System.Windows.Forms.Label
+   Friend WithEvents lblTopLinks As System.Windows.Forms.Label
    Friend WithEvents btnGoogle As System.Windows.Forms.Button
    Friend WithEvents btnMSNBC As System.Windows.Forms.Button
    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
